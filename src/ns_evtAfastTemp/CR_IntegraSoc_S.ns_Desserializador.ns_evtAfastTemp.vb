@@ -448,3 +448,83 @@ Public Class eSocialEvtAfastTempInfoAfastamentoInfoRetif
 
 End Class
 End Namespace
+Namespace ns_evtAfastTemp
+<GeneratedCodeAttribute("xsd", "4.8.3928.0"), SerializableAttribute(), _
+ DebuggerStepThroughAttribute(), DesignerCategoryAttribute("code"), _
+ XmlTypeAttribute(AnonymousType:=True, Namespace:="http://www.esocial.gov.br/schema/evt/evtAfastTemp/v_S_01_00_00")> _
+Public Class eSocialEvtAfastTempInfoAfastamentoIniAfastamentoInfoCessao
+
+    Private cnpjCessField As String
+
+    Private infOnusField As Short
+
+    Public Property cnpjCess() As String
+        Get
+            Return Me.cnpjCessField
+        End Get
+        Set(ByVal value As String)
+            Me.cnpjCessField = Value
+        End Set
+    End Property
+
+    Public Property infOnus() As Short
+        Get
+            Return Me.infOnusField
+        End Get
+        Set(ByVal value As Short)
+            Me.infOnusField = Value
+        End Set
+    End Property
+
+End Class
+End Namespace
+Namespace ns_evtAfastTemp
+<GeneratedCodeAttribute("xsd", "4.8.3928.0"), SerializableAttribute(), _
+ DebuggerStepThroughAttribute(), DesignerCategoryAttribute("code"), _
+ XmlTypeAttribute(AnonymousType:=True, Namespace:="http://www.esocial.gov.br/schema/evt/evtAfastTemp/v_S_01_00_00")> _
+Public Class eSocialEvtAfastTempInfoAfastamentoIniAfastamentoInfoMandSind
+
+    Private cnpjSindField As String
+
+    Private infOnusRemunField As Short
+
+    Public Property cnpjSind() As String
+        Get
+            Return Me.cnpjSindField
+        End Get
+        Set(ByVal value As String)
+            Me.cnpjSindField = Value
+        End Set
+    End Property
+
+    Public Property infOnusRemun() As Short
+        Get
+            Return Me.infOnusRemunField
+        End Get
+        Set(ByVal value As Short)
+            Me.infOnusRemunField = Value
+        End Set
+    End Property
+
+End Class
+End Namespace
+Namespace ns_evtAfastTemp
+<GeneratedCodeAttribute("xsd", "4.8.3928.0"), SerializableAttribute(), _
+ DebuggerStepThroughAttribute(), DesignerCategoryAttribute("code"), _
+ XmlTypeAttribute(AnonymousType:=True, Namespace:="http://www.esocial.gov.br/schema/evt/evtAfastTemp/v_S_01_00_00")> _
+Public Class eSocialEvtAfastTempInfoAfastamentoFimAfastamento
+
+    Private dtTermAfastField As Date
+
+    <XmlElementAttribute(DataType:="date")> _
+    Public Property dtTermAfast() As Date
+        Get
+            Return Me.dtTermAfastField
+        End Get
+        Set(ByVal value As Date)
+            Me.dtTermAfastField = Value
+        End Set
+    End Property
+
+End Class
+End Namespace

@@ -687,4 +687,106 @@ Namespace ns_evtCAT
             End Set
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtCAT/v_S_01_00_00")> _
+    Partial Public Class evtCATCatLocalAcidenteIdeLocalAcid
+        Private tpInscField As Short
+        Private nrInscField As String
+
+        '''<remarks/>
+        Public Property tpInsc() As Short
+            Get
+                Return Me.tpInscField
+            End Get
+            Set(value As Short)
+                Me.tpInscField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property nrInsc() As String
+            Get
+                Return Me.nrInscField
+            End Get
+            Set(value As String)
+                Me.nrInscField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtCAT/v_S_01_00_00")> _
+    Partial Public Class evtCATCatParteAtingida
+        Private codParteAtingField As String
+        Private lateralidadeField As Short
+
+        <System.Xml.Serialization.XmlElementAttribute(DataType:="integer")> _
+         Public Property codParteAting() As String
+            Get
+                Return Me.codParteAtingField
+            End Get
+            Set(value As String)
+                Me.codParteAtingField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property lateralidade() As Short
+            Get
+                Return Me.lateralidadeField
+            End Get
+            Set(value As Short)
+                Me.lateralidadeField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtCAT/v_S_01_00_00")> _
+    Partial Public Class evtCATCatAgenteCausador
+        Private codAgntCausadorField As String
+
+        <System.Xml.Serialization.XmlElementAttribute(DataType:="integer")> _
+         Public Property codAgntCausador() As String
+            Get
+                Return Me.codAgntCausadorField
+            End Get
+            Set(value As String)
+                Me.codAgntCausadorField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtCAT/v_S_01_00_00")> _
+    Partial Public Class evtCATCatCatOrigem
+        Private nrRecCatOrigField As String
+
+        '''<remarks/>
+        Public Property nrRecCatOrig() As String
+            Get
+                Return Me.nrRecCatOrigField
+            End Get
+            Set(value As String)
+                Me.nrRecCatOrigField = value
+            End Set
+        End Property
+    End Class
 End Namespace
