@@ -528,3 +528,163 @@ Public Class eSocialEvtAfastTempInfoAfastamentoFimAfastamento
 
 End Class
 End Namespace
+Namespace ns_evtAfastTemp
+<GeneratedCodeAttribute("xsd", "4.8.3928.0"), SerializableAttribute(), _
+ DebuggerStepThroughAttribute(), DesignerCategoryAttribute("code"), _
+ XmlTypeAttribute(AnonymousType:=True, Namespace:="http://www.esocial.gov.br/schema/evt/evtAfastTemp/v_S_01_00_00"), _
+ XmlRootAttribute(Namespace:="http://www.esocial.gov.br/schema/evt/evtAfastTemp/v_S_01_00_00", IsNullable:=False)> _
+Public Class eSocial
+
+    Private evtAfastTempField As eSocialEvtAfastTemp
+
+    Public Sub New()
+        MyBase.New()
+        Me.evtAfastTempField = New eSocialEvtAfastTemp()
+    End Sub
+
+    Public Property evtAfastTemp() As eSocialEvtAfastTemp
+        Get
+            Return Me.evtAfastTempField
+        End Get
+        Set(ByVal value As eSocialEvtAfastTemp)
+            Me.evtAfastTempField = Value
+        End Set
+    End Property
+
+End Class
+End Namespace
+Namespace ns_evtAfastTemp
+<GeneratedCodeAttribute("xsd", "4.8.3928.0"), SerializableAttribute(), _
+ DebuggerStepThroughAttribute(), DesignerCategoryAttribute("code"), _
+ XmlTypeAttribute(AnonymousType:=True, Namespace:="http://www.esocial.gov.br/schema/evt/evtAfastTemp/v_S_01_00_00")> _
+Public Class eSocialEvtAfastTemp
+
+    Private ideEventoField As T_ideEvento_trab
+
+    Private ideEmpregadorField As T_ideEmpregador
+
+    Private ideVinculoField As eSocialEvtAfastTempIdeVinculo
+
+    Private infoAfastamentoField As eSocialEvtAfastTempInfoAfastamento
+
+    Private IdField As String
+
+    Public Sub New()
+        MyBase.New()
+        Me.ideEventoField = New T_ideEvento_trab()
+        Me.ideEmpregadorField = New T_ideEmpregador()
+        Me.ideVinculoField = New eSocialEvtAfastTempIdeVinculo()
+        Me.infoAfastamentoField = New eSocialEvtAfastTempInfoAfastamento()
+    End Sub
+
+    Public Property ideEvento() As T_ideEvento_trab
+        Get
+            Return Me.ideEventoField
+        End Get
+        Set(ByVal value As T_ideEvento_trab)
+            Me.ideEventoField = Value
+        End Set
+    End Property
+
+    Public Property ideEmpregador() As T_ideEmpregador
+        Get
+            Return Me.ideEmpregadorField
+        End Get
+        Set(ByVal value As T_ideEmpregador)
+            Me.ideEmpregadorField = Value
+        End Set
+    End Property
+
+    Public Property ideVinculo() As eSocialEvtAfastTempIdeVinculo
+        Get
+            Return Me.ideVinculoField
+        End Get
+        Set(ByVal value As eSocialEvtAfastTempIdeVinculo)
+            Me.ideVinculoField = Value
+        End Set
+    End Property
+
+    Public Property infoAfastamento() As eSocialEvtAfastTempInfoAfastamento
+        Get
+            Return Me.infoAfastamentoField
+        End Get
+        Set(ByVal value As eSocialEvtAfastTempInfoAfastamento)
+            Me.infoAfastamentoField = Value
+        End Set
+    End Property
+
+    <XmlAttributeAttribute(DataType:="ID")> _
+    Public Property Id() As String
+        Get
+            Return Me.IdField
+        End Get
+        Set(ByVal value As String)
+            Me.IdField = Value
+        End Set
+    End Property
+
+End Class
+End Namespace
+Namespace ns_evtAfastTemp
+<GeneratedCodeAttribute("xsd", "4.8.3928.0"), SerializableAttribute(), _
+ DebuggerStepThroughAttribute(), DesignerCategoryAttribute("code"), _
+ XmlTypeAttribute(Namespace:="http://www.esocial.gov.br/schema/evt/evtAfastTemp/v_S_01_00_00")> _
+Public Class T_ideEvento_trab
+
+    Private indRetifField As Short
+
+    Private nrReciboField As String
+
+    Private tpAmbField As Short
+
+    Private procEmiField As Short
+
+    Private verProcField As String
+
+    Public Property indRetif() As Short
+        Get
+            Return Me.indRetifField
+        End Get
+        Set(ByVal value As Short)
+            Me.indRetifField = Value
+        End Set
+    End Property
+
+    Public Property nrRecibo() As String
+        Get
+            Return Me.nrReciboField
+        End Get
+        Set(ByVal value As String)
+            Me.nrReciboField = Value
+        End Set
+    End Property
+
+    Public Property tpAmb() As Short
+        Get
+            Return Me.tpAmbField
+        End Get
+        Set(ByVal value As Short)
+            Me.tpAmbField = Value
+        End Set
+    End Property
+
+    Public Property procEmi() As Short
+        Get
+            Return Me.procEmiField
+        End Get
+        Set(ByVal value As Short)
+            Me.procEmiField = Value
+        End Set
+    End Property
+
+    Public Property verProc() As String
+        Get
+            Return Me.verProcField
+        End Get
+        Set(ByVal value As String)
+            Me.verProcField = Value
+        End Set
+    End Property
+
+End Class
+End Namespace

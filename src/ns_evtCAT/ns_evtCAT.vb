@@ -789,4 +789,154 @@ Namespace ns_evtCAT
             End Set
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtCAT/v_S_01_00_00"), _
+     System.Xml.Serialization.XmlRootAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtCAT/v_S_01_00_00", IsNullable:=False)> _
+    Partial Public Class eSocial
+        Private evtCATField As New evtCAT
+
+        '''<remarks/>
+        Public Property evtCAT() As evtCAT
+            Get
+                Return Me.evtCATField
+            End Get
+            Set(value As evtCAT)
+                Me.evtCATField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtCAT/v_S_01_00_00")> _
+    Partial Public Class evtCAT
+        Private ideEventoField As New T_ideEvento_trab
+        Private ideEmpregadorField As New T_ideEmpregador
+        Private ideVinculoField As New T_ideVinculo_sst
+        Private catField As New evtCATCat
+        Private IdField As String
+
+        '''<remarks/>
+        Public Property ideEvento() As T_ideEvento_trab
+            Get
+                Return Me.ideEventoField
+            End Get
+            Set(value As T_ideEvento_trab)
+                Me.ideEventoField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property ideEmpregador() As T_ideEmpregador
+            Get
+                Return Me.ideEmpregadorField
+            End Get
+            Set(value As T_ideEmpregador)
+                Me.ideEmpregadorField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property ideVinculo() As T_ideVinculo_sst
+            Get
+                Return Me.ideVinculoField
+            End Get
+            Set(value As T_ideVinculo_sst)
+                Me.ideVinculoField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property cat() As evtCATCat
+            Get
+                Return Me.catField
+            End Get
+            Set(value As evtCATCat)
+                Me.catField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlAttributeAttribute(DataType:="ID")> _
+        Public Property Id() As String
+            Get
+                Return Me.IdField
+            End Get
+            Set(value As String)
+                Me.IdField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtCAT/v_S_01_00_00")> _
+    Partial Public Class T_ideEvento_trab
+        Private indRetifField As Short
+        Private nrReciboField As String
+        Private tpAmbField As Short
+        Private procEmiField As Short
+        Private verProcField As String
+
+        '''<remarks/>
+        Public Property indRetif() As Short
+            Get
+                Return Me.indRetifField
+            End Get
+            Set(value As Short)
+                Me.indRetifField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property nrRecibo() As String
+            Get
+                Return Me.nrReciboField
+            End Get
+            Set(value As String)
+                Me.nrReciboField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property tpAmb() As Short
+            Get
+                Return Me.tpAmbField
+            End Get
+            Set(value As Short)
+                Me.tpAmbField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property procEmi() As Short
+            Get
+                Return Me.procEmiField
+            End Get
+            Set(value As Short)
+                Me.procEmiField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property verProc() As String
+            Get
+                Return Me.verProcField
+            End Get
+            Set(value As String)
+                Me.verProcField = value
+            End Set
+        End Property
+    End Class
 End Namespace

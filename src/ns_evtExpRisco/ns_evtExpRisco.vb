@@ -479,4 +479,454 @@ Namespace ns_evtExpRisco
             End Set
         End Property
     End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v_S_01_00_00"), _
+     System.Xml.Serialization.XmlRootAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v_S_01_00_00", IsNullable:=False)> _
+    Partial Public Class eSocial
+
+        Private evtExpRiscoField As New eSocialEvtExpRisco
+
+        '''<remarks/>
+        Public Property evtExpRisco() As eSocialEvtExpRisco
+            Get
+                Return Me.evtExpRiscoField
+            End Get
+            Set(ByVal value As eSocialEvtExpRisco)
+                Me.evtExpRiscoField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v_S_01_00_00")> _
+    Partial Public Class eSocialEvtExpRisco
+
+        Private ideEventoField As New T_ideEvento_trab
+
+        Private ideEmpregadorField As New T_ideEmpregador
+
+        Private ideVinculoField As New T_ideVinculo_sst
+
+        Private infoExpRiscoField As New eSocialEvtExpRiscoInfoExpRisco
+
+        Private IdField As String
+
+        '''<remarks/>
+        Public Property ideEvento() As T_ideEvento_trab
+            Get
+                Return Me.ideEventoField
+            End Get
+            Set(ByVal value As T_ideEvento_trab)
+                Me.ideEventoField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property ideEmpregador() As T_ideEmpregador
+            Get
+                Return Me.ideEmpregadorField
+            End Get
+            Set(ByVal value As T_ideEmpregador)
+                Me.ideEmpregadorField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property ideVinculo() As T_ideVinculo_sst
+            Get
+                Return Me.ideVinculoField
+            End Get
+            Set(ByVal value As T_ideVinculo_sst)
+                Me.ideVinculoField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property infoExpRisco() As eSocialEvtExpRiscoInfoExpRisco
+            Get
+                Return Me.infoExpRiscoField
+            End Get
+            Set(ByVal value As eSocialEvtExpRiscoInfoExpRisco)
+                Me.infoExpRiscoField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlAttributeAttribute(DataType:="ID")> _
+        Public Property Id() As String
+            Get
+                Return Me.IdField
+            End Get
+            Set(ByVal value As String)
+                Me.IdField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v_S_01_00_00")> _
+    Partial Public Class T_ideEvento_trab
+
+        Private indRetifField As Short
+
+        Private nrReciboField As String
+
+        Private tpAmbField As Short
+
+        Private procEmiField As Short
+
+        Private verProcField As String
+
+        '''<remarks/>
+        Public Property indRetif() As Short
+            Get
+                Return Me.indRetifField
+            End Get
+            Set(ByVal value As Short)
+                Me.indRetifField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property nrRecibo() As String
+            Get
+                Return Me.nrReciboField
+            End Get
+            Set(ByVal value As String)
+                Me.nrReciboField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property tpAmb() As Short
+            Get
+                Return Me.tpAmbField
+            End Get
+            Set(ByVal value As Short)
+                Me.tpAmbField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property procEmi() As Short
+            Get
+                Return Me.procEmiField
+            End Get
+            Set(ByVal value As Short)
+                Me.procEmiField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property verProc() As String
+            Get
+                Return Me.verProcField
+            End Get
+            Set(ByVal value As String)
+                Me.verProcField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v_S_01_00_00")> _
+    Partial Public Class T_ideEmpregador
+
+        Private tpInscField As Short
+
+        Private nrInscField As String
+
+        '''<remarks/>
+        Public Property tpInsc() As Short
+            Get
+                Return Me.tpInscField
+            End Get
+            Set(ByVal value As Short)
+                Me.tpInscField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property nrInsc() As String
+            Get
+                Return Me.nrInscField
+            End Get
+            Set(ByVal value As String)
+                Me.nrInscField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v_S_01_00_00")> _
+    Partial Public Class T_ideVinculo_sst
+
+        Private cpfTrabField As String
+
+        Private matriculaField As String
+
+        Private codCategField As String
+
+        '''<remarks/>
+        Public Property cpfTrab() As String
+            Get
+                Return Me.cpfTrabField
+            End Get
+            Set(ByVal value As String)
+                Me.cpfTrabField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property matricula() As String
+            Get
+                Return Me.matriculaField
+            End Get
+            Set(ByVal value As String)
+                Me.matriculaField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute(DataType:="integer")> _
+        Public Property codCateg() As String
+            Get
+                Return Me.codCategField
+            End Get
+            Set(ByVal value As String)
+                Me.codCategField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v_S_01_00_00")> _
+    Partial Public Class eSocialEvtExpRiscoInfoExpRisco
+
+        Private dtIniCondicaoField As Date
+
+        Private dtFimCondicaoField As Date
+
+        Private dtFimCondicaoFieldSpecified As Boolean
+
+        Private infoAmbField As eSocialEvtExpRiscoInfoExpRiscoInfoAmb()
+
+        Private infoAtivField As New eSocialEvtExpRiscoInfoExpRiscoInfoAtiv
+
+        Private agNocField As eSocialEvtExpRiscoInfoExpRiscoAgNoc()
+
+        Private respRegField As eSocialEvtExpRiscoInfoExpRiscoRespReg()
+
+        Private obsField As New eSocialEvtExpRiscoInfoExpRiscoObs
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute(DataType:="date")> _
+        Public Property dtIniCondicao() As Date
+            Get
+                Return Me.dtIniCondicaoField
+            End Get
+            Set(ByVal value As Date)
+                Me.dtIniCondicaoField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute(DataType:="date")> _
+        Public Property dtFimCondicao() As Date
+            Get
+                Return Me.dtFimCondicaoField
+            End Get
+            Set(ByVal value As Date)
+                Me.dtFimCondicaoField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlIgnoreAttribute()> _
+        Public Property dtFimCondicaoSpecified() As Boolean
+            Get
+                Return Me.dtFimCondicaoFieldSpecified
+            End Get
+            Set(ByVal value As Boolean)
+                Me.dtFimCondicaoFieldSpecified = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("infoAmb")> _
+        Public Property infoAmb() As eSocialEvtExpRiscoInfoExpRiscoInfoAmb()
+            Get
+                Return Me.infoAmbField
+            End Get
+            Set(ByVal value As eSocialEvtExpRiscoInfoExpRiscoInfoAmb())
+                Me.infoAmbField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property infoAtiv() As eSocialEvtExpRiscoInfoExpRiscoInfoAtiv
+            Get
+                Return Me.infoAtivField
+            End Get
+            Set(ByVal value As eSocialEvtExpRiscoInfoExpRiscoInfoAtiv)
+                Me.infoAtivField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("agNoc")> _
+        Public Property agNoc() As eSocialEvtExpRiscoInfoExpRiscoAgNoc()
+            Get
+                Return Me.agNocField
+            End Get
+            Set(ByVal value As eSocialEvtExpRiscoInfoExpRiscoAgNoc())
+                Me.agNocField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("respReg")> _
+        Public Property respReg() As eSocialEvtExpRiscoInfoExpRiscoRespReg()
+            Get
+                Return Me.respRegField
+            End Get
+            Set(ByVal value As eSocialEvtExpRiscoInfoExpRiscoRespReg())
+                Me.respRegField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property obs() As eSocialEvtExpRiscoInfoExpRiscoObs
+            Get
+                Return Me.obsField
+            End Get
+            Set(ByVal value As eSocialEvtExpRiscoInfoExpRiscoObs)
+                Me.obsField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v_S_01_00_00")> _
+    Partial Public Class eSocialEvtExpRiscoInfoExpRiscoInfoAmb
+
+        Private localAmbField As Short
+
+        Private dscSetorField As String
+
+        Private tpInscField As Short
+
+        Private nrInscField As String
+
+        '''<remarks/>
+        Public Property localAmb() As Short
+            Get
+                Return Me.localAmbField
+            End Get
+            Set(ByVal value As Short)
+                Me.localAmbField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property dscSetor() As String
+            Get
+                Return Me.dscSetorField
+            End Get
+            Set(ByVal value As String)
+                Me.dscSetorField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property tpInsc() As Short
+            Get
+                Return Me.tpInscField
+            End Get
+            Set(ByVal value As Short)
+                Me.tpInscField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property nrInsc() As String
+            Get
+                Return Me.nrInscField
+            End Get
+            Set(ByVal value As String)
+                Me.nrInscField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v_S_01_00_00")> _
+    Partial Public Class eSocialEvtExpRiscoInfoExpRiscoInfoAtiv
+
+        Private dscAtivDesField As String
+
+        '''<remarks/>
+        Public Property dscAtivDes() As String
+            Get
+                Return Me.dscAtivDesField
+            End Get
+            Set(ByVal value As String)
+                Me.dscAtivDesField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtExpRisco/v_S_01_00_00")> _
+    Partial Public Class eSocialEvtExpRiscoInfoExpRiscoObs
+
+        Private obsComplField As String
+
+        '''<remarks/>
+        Public Property obsCompl() As String
+            Get
+                Return Me.obsComplField
+            End Get
+            Set(ByVal value As String)
+                Me.obsComplField = value
+            End Set
+        End Property
+    End Class
 End Namespace
