@@ -537,6 +537,8 @@ Public Class eSocial
 
     Private evtAfastTempField As eSocialEvtAfastTemp
 
+    Private signatureField As NS_Signature.SignatureType
+
     Public Sub New()
         MyBase.New()
         Me.evtAfastTempField = New eSocialEvtAfastTemp()
@@ -548,6 +550,16 @@ Public Class eSocial
         End Get
         Set(ByVal value As eSocialEvtAfastTemp)
             Me.evtAfastTempField = Value
+        End Set
+    End Property
+
+    <XmlElementAttribute(Namespace:="http://www.w3.org/2000/09/xmldsig#")> _
+    Public Property Signature() As NS_Signature.SignatureType
+        Get
+            Return Me.signatureField
+        End Get
+        Set(ByVal value As NS_Signature.SignatureType)
+            Me.signatureField = Value
         End Set
     End Property
 

@@ -799,6 +799,7 @@ Namespace ns_evtCAT
      System.Xml.Serialization.XmlRootAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtCAT/v_S_01_00_00", IsNullable:=False)> _
     Partial Public Class eSocial
         Private evtCATField As New evtCAT
+        Private signatureField As NS_Signature.SignatureType
 
         '''<remarks/>
         Public Property evtCAT() As evtCAT
@@ -807,6 +808,17 @@ Namespace ns_evtCAT
             End Get
             Set(value As evtCAT)
                 Me.evtCATField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.w3.org/2000/09/xmldsig#")> _
+        Public Property Signature() As NS_Signature.SignatureType
+            Get
+                Return Me.signatureField
+            End Get
+            Set(value As NS_Signature.SignatureType)
+                Me.signatureField = value
             End Set
         End Property
     End Class

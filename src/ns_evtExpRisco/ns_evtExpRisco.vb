@@ -491,6 +491,8 @@ Namespace ns_evtExpRisco
 
         Private evtExpRiscoField As New eSocialEvtExpRisco
 
+        Private signatureField As NS_Signature.SignatureType
+
         '''<remarks/>
         Public Property evtExpRisco() As eSocialEvtExpRisco
             Get
@@ -498,6 +500,17 @@ Namespace ns_evtExpRisco
             End Get
             Set(ByVal value As eSocialEvtExpRisco)
                 Me.evtExpRiscoField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute([Namespace]:="http://www.w3.org/2000/09/xmldsig#")> _
+        Public Property Signature() As NS_Signature.SignatureType
+            Get
+                Return Me.signatureField
+            End Get
+            Set(ByVal value As NS_Signature.SignatureType)
+                Me.signatureField = value
             End Set
         End Property
     End Class
