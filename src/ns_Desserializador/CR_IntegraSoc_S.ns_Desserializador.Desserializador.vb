@@ -24,9 +24,9 @@ Public Class Desserializador
             ' The caller must pass a non-null instance of the target type, because its runtime
             ' type picks the serializer. Passing Nothing fails and lands in the Catch.
             Dim xmlSerial As New XmlSerializer(entidade.GetType())
-            ' The loaded document is re-encoded as UTF-8 text and read back, so the file's own
-            ' encoding does not matter past Load.
-            Dim memoryStream = New MemoryStream(Encoding.UTF8.GetBytes(xmlDoc.InnerXml))
+            ' The loaded root element, without the file's declaration, is re-encoded as UTF-8 text
+            ' and read back, so the file's own encoding does not matter past Load.
+            Dim memoryStream = New MemoryStream(Encoding.UTF8.GetBytes(xmlDoc.DocumentElement.OuterXml))
             entidade = xmlSerial.Deserialize(memoryStream)
         Catch e As Exception
             ' On failure the typed object is replaced by this message string. Callers must check
