@@ -5,9 +5,7 @@ Public Class AssinaturaTests
 
     <Fact>
     Public Sub Signature_ELidaEEscritaDeVolta()
-        Dim entidade As Object = New ns_evtCAT.eSocial()
-        Assert.False(New Desserializador().Desserializar(DesserializadorTests.Dado("evtCAT.xml"), entidade))
-        Dim lido As ns_evtCAT.eSocial = entidade
+        Dim lido = EventosTests.Ler(Of ns_evtCAT.eSocial)("evtCAT.xml")
         With lido.Signature
             Assert.Equal(C14N, .SignedInfo.CanonicalizationMethod.Algorithm)
             Assert.Equal("http://www.w3.org/2001/04/xmldsig-more#rsa-sha256", .SignedInfo.SignatureMethod.Algorithm)
@@ -50,8 +48,7 @@ Public Class AssinaturaTests
     <Fact>
     Public Sub AssinarXML_AssinaOQueSerializarEscreveu()
         Dim desserializador As New Desserializador()
-        Dim entidade As Object = New ns_evtAfastTemp.eSocial()
-        Assert.False(desserializador.Desserializar(DesserializadorTests.Dado("evtAfastTemp.xml"), entidade))
+        Dim entidade = EventosTests.Ler(Of ns_evtAfastTemp.eSocial)("evtAfastTemp.xml")
         Dim arquivo = Path.GetTempFileName()
         Dim certificado = NovoCertificado()
         Try

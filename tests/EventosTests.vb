@@ -1,6 +1,6 @@
 Public Class EventosTests
 
-    Private Shared Function Ler(Of T As New)(arquivo As String) As T
+    Friend Shared Function Ler(Of T As New)(arquivo As String) As T
         Dim entidade As Object = New T()
         Assert.False(New Desserializador().Desserializar(DesserializadorTests.Dado(arquivo), entidade), CStr(If(TypeOf entidade Is String, entidade, "")))
         Return entidade
