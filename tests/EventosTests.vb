@@ -33,6 +33,17 @@ Public Class EventosTests
             Assert.Equal("12345678901234567890", .nrProc)
         End With
         Assert.Equal(New Date(2026, 4, 10), evento.infoAfastamento.fimAfastamento.dtTermAfast)
+
+        ' A file that declares another encoding reads the same, accents included.
+        Dim latin1 = Path.GetTempFileName()
+        Try
+            File.WriteAllText(latin1, File.ReadAllText(DesserializadorTests.Dado("evtAfastTemp.xml")).Replace("UTF-8", "ISO-8859-1"), Text.Encoding.Latin1)
+            Dim entidade As Object = New ns_evtAfastTemp.eSocial()
+            Assert.False(New Desserializador().Desserializar(latin1, entidade))
+            Assert.Equal("Afastamento por doença", DirectCast(entidade, ns_evtAfastTemp.eSocial).evtAfastTemp.infoAfastamento.iniAfastamento.observacao)
+        Finally
+            File.Delete(latin1)
+        End Try
     End Sub
 
     <Fact>
