@@ -5,7 +5,7 @@ Public Class AssinaturaTests
 
     <Fact>
     Public Sub Signature_ELidaEEscritaDeVolta()
-        Dim lido = EventosTests.Ler(Of ns_evtCAT.eSocial)("evtCAT.xml")
+        Dim lido = EventosTests.Ler(Of ns_evtCAT.eSocial)(DesserializadorTests.Dado("evtCAT.xml"))
         With lido.Signature
             Assert.Equal(C14N, .SignedInfo.CanonicalizationMethod.Algorithm)
             Assert.Equal("http://www.w3.org/2001/04/xmldsig-more#rsa-sha256", .SignedInfo.SignatureMethod.Algorithm)
@@ -48,7 +48,7 @@ Public Class AssinaturaTests
     <Fact>
     Public Sub AssinarXML_AssinaOQueSerializarEscreveu()
         Dim desserializador As New Desserializador()
-        Dim entidade = EventosTests.Ler(Of ns_evtAfastTemp.eSocial)("evtAfastTemp.xml")
+        Dim entidade = EventosTests.Ler(Of ns_evtAfastTemp.eSocial)(DesserializadorTests.Dado("evtAfastTemp.xml"))
         Dim arquivo = Path.GetTempFileName()
         Dim certificado = NovoCertificado()
         Try
@@ -62,9 +62,7 @@ Public Class AssinaturaTests
             verificador.LoadXml(assinado.DocumentElement.LastChild)
             Assert.True(verificador.CheckSignature(certificado, True))
 
-            Dim lido As Object = New ns_evtAfastTemp.eSocial()
-            Assert.False(desserializador.Desserializar(arquivo, lido))
-            With DirectCast(lido, ns_evtAfastTemp.eSocial).Signature
+            With EventosTests.Ler(Of ns_evtAfastTemp.eSocial)(arquivo).Signature
                 Assert.Equal({"http://www.w3.org/2000/09/xmldsig#enveloped-signature", C14N}, .SignedInfo.Reference(0).Transforms.Select(Function(t) t.Algorithm))
                 Assert.Equal(certificado.RawData, DirectCast(.KeyInfo.Items(0), X509DataType).X509Certificate)
             End With

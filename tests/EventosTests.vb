@@ -1,14 +1,14 @@
 Public Class EventosTests
 
-    Friend Shared Function Ler(Of T As New)(arquivo As String) As T
+    Friend Shared Function Ler(Of T As New)(caminho As String) As T
         Dim entidade As Object = New T()
-        Assert.False(New Desserializador().Desserializar(DesserializadorTests.Dado(arquivo), entidade), CStr(If(TypeOf entidade Is String, entidade, "")))
+        Assert.False(New Desserializador().Desserializar(caminho, entidade), CStr(If(TypeOf entidade Is String, entidade, "")))
         Return entidade
     End Function
 
     <Fact>
     Public Sub Desserializar_LeOS2230()
-        Dim evento = Ler(Of ns_evtAfastTemp.eSocial)("evtAfastTemp.xml").evtAfastTemp
+        Dim evento = Ler(Of ns_evtAfastTemp.eSocial)(DesserializadorTests.Dado("evtAfastTemp.xml")).evtAfastTemp
         Assert.Equal("ID1112223330000002026121506000000001", evento.Id)
         With evento.ideEvento
             Assert.Equal({2S, 2S, 1S}, {.indRetif, .tpAmb, .procEmi})
@@ -38,9 +38,7 @@ Public Class EventosTests
         Dim latin1 = Path.GetTempFileName()
         Try
             File.WriteAllText(latin1, File.ReadAllText(DesserializadorTests.Dado("evtAfastTemp.xml")).Replace("UTF-8", "ISO-8859-1"), Text.Encoding.Latin1)
-            Dim entidade As Object = New ns_evtAfastTemp.eSocial()
-            Assert.False(New Desserializador().Desserializar(latin1, entidade))
-            Assert.Equal("Afastamento por doença", DirectCast(entidade, ns_evtAfastTemp.eSocial).evtAfastTemp.infoAfastamento.iniAfastamento.observacao)
+            Assert.Equal("Afastamento por doença", Ler(Of ns_evtAfastTemp.eSocial)(latin1).evtAfastTemp.infoAfastamento.iniAfastamento.observacao)
         Finally
             File.Delete(latin1)
         End Try
@@ -48,7 +46,7 @@ Public Class EventosTests
 
     <Fact>
     Public Sub Desserializar_LeOS2210()
-        Dim evento = Ler(Of ns_evtCAT.eSocial)("evtCAT.xml").evtCAT
+        Dim evento = Ler(Of ns_evtCAT.eSocial)(DesserializadorTests.Dado("evtCAT.xml")).evtCAT
         Assert.Equal("ID1112223330000002026121506000000002", evento.Id)
         Assert.Equal({1S, 2S, 1S, 1S}, {evento.ideEvento.indRetif, evento.ideEvento.tpAmb, evento.ideEvento.procEmi, evento.ideEmpregador.tpInsc})
         Assert.Equal({"1.2.0000000000000000002", "1.0", "11222333", "12345678909", "M-002", "101"},
@@ -81,7 +79,7 @@ Public Class EventosTests
 
     <Fact>
     Public Sub Desserializar_LeOS2240ETrataArrayDosAgentes()
-        Dim evento = Ler(Of ns_evtExpRisco.eSocial)("evtExpRisco.xml").evtExpRisco
+        Dim evento = Ler(Of ns_evtExpRisco.eSocial)(DesserializadorTests.Dado("evtExpRisco.xml")).evtExpRisco
         Assert.Equal("ID1112223330000002026121506000000003", evento.Id)
         Assert.Equal({1S, 2S, 1S, 2S}, {evento.ideEvento.indRetif, evento.ideEvento.tpAmb, evento.ideEvento.procEmi, evento.ideEmpregador.tpInsc})
         Assert.Equal({"1.2.0000000000000000004", "1.0", "12345678901", "98765432100", "M-003", "102"},
@@ -124,7 +122,7 @@ Public Class EventosTests
 
     <Fact>
     Public Sub Serializar_EscreveDeVoltaOQueFoiLido()
-        Dim lido = Ler(Of ns_evtAfastTemp.eSocial)("evtAfastTemp.xml")
+        Dim lido = Ler(Of ns_evtAfastTemp.eSocial)(DesserializadorTests.Dado("evtAfastTemp.xml"))
         Dim escrito = New Desserializador().Serializar(Of ns_evtAfastTemp.eSocial)(lido)
         Dim original = XDocument.Load(DesserializadorTests.Dado("evtAfastTemp.xml"))
         Dim lidoDeVolta = XDocument.Parse(escrito.OuterXml)
