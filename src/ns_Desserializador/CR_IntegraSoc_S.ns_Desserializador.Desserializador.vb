@@ -37,8 +37,7 @@ Public Class Desserializador
     End Function
     Public Function Serializar(Of T)(entidade As T) As Xml.XmlDocument Implements IDesserializador.Serializar
         ' Uses the declared T, not the runtime type of entidade, to build the serializer.
-        Dim tipo As Type = GetType(T)
-        Dim xmlSerial As New XmlSerializer(tipo)
+        Dim xmlSerial As New XmlSerializer(GetType(T))
         Dim sw As New StringWriter()
         xmlSerial.Serialize(New Xml.XmlTextWriter(sw), entidade)
         Dim doc = New Xml.XmlDocument()
